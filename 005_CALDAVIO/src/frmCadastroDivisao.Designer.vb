@@ -1,0 +1,142 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCadastroDivisao
+    Inherits CALDAVIO.frmCadastro
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroDivisao))
+        Me.btnIncluirProduto = New System.Windows.Forms.Button()
+        Me.btnExcluirProduto = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.lblCodigo = New System.Windows.Forms.Label()
+        Me.gvDivisao = New System.Windows.Forms.DataGridView()
+        Me.txtDescricao = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.gvDivisao, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.btnIncluirProduto)
+        Me.GroupBox1.Controls.Add(Me.btnExcluirProduto)
+        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.lblCodigo)
+        Me.GroupBox1.Controls.Add(Me.gvDivisao)
+        Me.GroupBox1.Controls.Add(Me.txtDescricao)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Size = New System.Drawing.Size(629, 377)
+        '
+        'btnGravar
+        '
+        Me.btnGravar.Location = New System.Drawing.Point(533, 395)
+        '
+        'btnSair
+        '
+        Me.btnSair.Location = New System.Drawing.Point(589, 395)
+        '
+        'btnIncluirProduto
+        '
+        Me.btnIncluirProduto.Image = CType(resources.GetObject("btnIncluirProduto.Image"), System.Drawing.Image)
+        Me.btnIncluirProduto.Location = New System.Drawing.Point(502, 54)
+        Me.btnIncluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnIncluirProduto.Name = "btnIncluirProduto"
+        Me.btnIncluirProduto.Size = New System.Drawing.Size(52, 41)
+        Me.btnIncluirProduto.TabIndex = 25
+        Me.btnIncluirProduto.UseVisualStyleBackColor = True
+        '
+        'btnExcluirProduto
+        '
+        Me.btnExcluirProduto.Image = CType(resources.GetObject("btnExcluirProduto.Image"), System.Drawing.Image)
+        Me.btnExcluirProduto.Location = New System.Drawing.Point(560, 54)
+        Me.btnExcluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnExcluirProduto.Name = "btnExcluirProduto"
+        Me.btnExcluirProduto.Size = New System.Drawing.Size(52, 41)
+        Me.btnExcluirProduto.TabIndex = 24
+        Me.btnExcluirProduto.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
+        Me.Button3.Location = New System.Drawing.Point(444, 54)
+        Me.Button3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(52, 41)
+        Me.Button3.TabIndex = 23
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'lblCodigo
+        '
+        Me.lblCodigo.AutoSize = True
+        Me.lblCodigo.Location = New System.Drawing.Point(11, 54)
+        Me.lblCodigo.Name = "lblCodigo"
+        Me.lblCodigo.Size = New System.Drawing.Size(0, 16)
+        Me.lblCodigo.TabIndex = 19
+        Me.lblCodigo.Visible = False
+        '
+        'gvDivisao
+        '
+        Me.gvDivisao.AllowUserToAddRows = False
+        Me.gvDivisao.AllowUserToDeleteRows = False
+        Me.gvDivisao.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.gvDivisao.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.gvDivisao.Location = New System.Drawing.Point(14, 103)
+        Me.gvDivisao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.gvDivisao.Name = "gvDivisao"
+        Me.gvDivisao.ReadOnly = True
+        Me.gvDivisao.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.gvDivisao.Size = New System.Drawing.Size(598, 264)
+        Me.gvDivisao.TabIndex = 22
+        '
+        'txtDescricao
+        '
+        Me.txtDescricao.Location = New System.Drawing.Point(89, 23)
+        Me.txtDescricao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.txtDescricao.Name = "txtDescricao"
+        Me.txtDescricao.Size = New System.Drawing.Size(523, 23)
+        Me.txtDescricao.TabIndex = 21
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(11, 26)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(72, 16)
+        Me.Label2.TabIndex = 20
+        Me.Label2.Text = "Descrição :"
+        '
+        'frmCadastroDivisao
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.ClientSize = New System.Drawing.Size(653, 440)
+        Me.Name = "frmCadastroDivisao"
+        Me.Text = "Cadastro de Divisão"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.gvDivisao, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnIncluirProduto As System.Windows.Forms.Button
+    Friend WithEvents btnExcluirProduto As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents lblCodigo As System.Windows.Forms.Label
+    Friend WithEvents gvDivisao As System.Windows.Forms.DataGridView
+    Friend WithEvents txtDescricao As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class
