@@ -1,10 +1,12 @@
 using System;
+using System.Configuration;
 using System.Data;
 using System.Data.SqlClient;
 
 public class clsBanco
 {
-	private string stringConexao = "Data Source=.\\SQLEXPRESS;Initial Catalog=CALDAVIO;Integrated Security=True";
+	// Both connection strings come from the program's configuration file (connectionStrings).
+	private string stringConexao = ConfigurationManager.ConnectionStrings["CALDAVIO"].ConnectionString;
 	
 
 	/// <summary>
@@ -31,7 +33,7 @@ public class clsBanco
 		SqlConnection Conn = new SqlConnection();
 
 
-		Conn.ConnectionString = "Data Source=.\\SQLEXPRESS;Initial Catalog=master;Integrated Security=True";
+		Conn.ConnectionString = ConfigurationManager.ConnectionStrings["master"].ConnectionString;
 
 		Conn.Open();
 
@@ -52,7 +54,7 @@ public class clsBanco
 	}
 
 
-	public void ExecutaComando(string strQuery)
+	public void ExecutaComando(string strQuery, params SqlParameter[] parametros)
 	{
 		SqlConnection Conn = new SqlConnection();
 		try
@@ -64,6 +66,7 @@ public class clsBanco
 			cmd.CommandText = strQuery;
 			cmd.CommandType = System.Data.CommandType.Text;
 			cmd.Connection = Conn;
+			cmd.Parameters.AddRange(parametros);
 
 			cmd.ExecuteNonQuery();
 
@@ -75,7 +78,7 @@ public class clsBanco
 	}
 
 
-	public DataSet RetornaDataSet(string strQuery)
+	public DataSet RetornaDataSet(string strQuery, params SqlParameter[] parametros)
 	{
 		SqlConnection Conn = new SqlConnection();
 
@@ -88,6 +91,7 @@ public class clsBanco
 			cmd.CommandText = strQuery;
 			cmd.CommandType = System.Data.CommandType.Text;
 			cmd.Connection = Conn;
+			cmd.Parameters.AddRange(parametros);
 
 			SqlDataAdapter da = new SqlDataAdapter();
 			DataSet dataSet = new DataSet();
@@ -111,7 +115,7 @@ public class clsBanco
 
 	}
 
-	public SqlDataReader RetornaDataReader(string strQuery)
+	public SqlDataReader RetornaDataReader(string strQuery, params SqlParameter[] parametros)
 	{
 		SqlConnection Conn = new SqlConnection();
 
@@ -124,6 +128,7 @@ public class clsBanco
 			cmd.CommandText = strQuery;
 			cmd.CommandType = System.Data.CommandType.Text;
 			cmd.Connection = Conn;
+			cmd.Parameters.AddRange(parametros);
 
 
 			SqlDataReader dataReader;
@@ -144,7 +149,7 @@ public class clsBanco
 	}
 
 
-	public SqlDataReader RetornaDataReaderMaster(string strQuery)
+	public SqlDataReader RetornaDataReaderMaster(string strQuery, params SqlParameter[] parametros)
 	{
 		SqlConnection Conn = new SqlConnection();
 
@@ -157,6 +162,7 @@ public class clsBanco
 			cmd.CommandText = strQuery;
 			cmd.CommandType = System.Data.CommandType.Text;
 			cmd.Connection = Conn;
+			cmd.Parameters.AddRange(parametros);
 
 
 			SqlDataReader dataReader;

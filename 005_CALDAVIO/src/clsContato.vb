@@ -165,14 +165,15 @@ Public Class clsContato
         Return objBanco.RetornaDataSet(varSQL.ToString)
     End Function
     ''' <summary>
-    ''' Returns a data reader, which needs its connection open while it is read. The caller must
-    ''' read it through and close it.
+    ''' Returns a data reader on the contact with this code, which needs its connection open while
+    ''' it is read. The caller must read it through and close it.
     ''' </summary>
-    Public Function SelectCONTATO() As SqlClient.SqlDataReader
+    Public Function SelectCONTATO(ByVal lngCodigo As Long) As SqlClient.SqlDataReader
         Dim objBanco As New clsBanco
 
         Dim varSql As String = "SELECT * FROM TBL_CONTATO"
-        Return objBanco.RetornaDataReader(varSql.ToString)
+        varSql &= " WHERE CODIGO_CONT = @CODIGO_CONT"
+        Return objBanco.RetornaDataReader(varSql.ToString, New SqlClient.SqlParameter("@CODIGO_CONT", lngCodigo))
     End Function
     'Deleta um elemento da TBL_CONTATO 
     Public Sub DeleteCONTATO(ByVal IntCodigo As Long)

@@ -339,6 +339,7 @@ Public Class clsEmpresa
             Return _ESTADOENTREGA_EMP
         End Get
         Set(ByVal value As String)
+            _ESTADOENTREGA_EMP = value
         End Set
     End Property
 

@@ -32,9 +32,9 @@ Public Class frmCadastroContato
             Dim Cont As New clsContato
             Dim dr As SqlDataReader
 
-            dr = Cont.SelectCONTATO
+            dr = Cont.SelectCONTATO(Codigo)
 
-            ' Only the first row is used. With no row, the fields stay blank.
+            ' With no row for Codigo, the fields stay blank.
             If dr.Read = True Then
 
                 txtNome_cont.Text = dr.Item("NOME_CONT")
@@ -91,4 +91,7 @@ Public Class frmCadastroContato
 
     End Sub
 
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class

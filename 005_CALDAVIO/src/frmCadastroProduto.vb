@@ -168,4 +168,8 @@ Public Class frmCadastroProduto
             End With
         End If
     End Sub
+
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class

@@ -69,4 +69,8 @@ Public Class frmCadastroRegiao
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         LimpaControle()
     End Sub
+
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class

@@ -76,4 +76,8 @@ Public Class frmConsultaEmpresa
         End If
 
     End Sub
+
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class

@@ -101,4 +101,7 @@ Public Class frmConsultaFuncionario
     End Sub
 #End Region
 
+    Private Sub btnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class
