@@ -27,11 +27,16 @@ Module mdlConfiguracao
     Public strSenhaCliente As String
     Public strConfirmaSenhaCliente As String
 
+    'O config.txt que o frmCliente grava
+    Public Function ArquivoConfig() As String
+        Return My.Application.Info.DirectoryPath.Replace("\bin\Debug", "") & "\config.txt"
+    End Function
+
     ''' <summary>
-    ''' Tela inicial do sistema, no mesmo caminho do config.txt que o frmCliente grava.
+    ''' Tela inicial do sistema: o login quando o config.txt existe, senão o cadastro do cliente.
     ''' </summary>
     Public Function TelaInicial() As Form
-        If IO.File.Exists(My.Application.Info.DirectoryPath.Replace("\bin\Debug", "") & "\config.txt") Then
+        If IO.File.Exists(ArquivoConfig()) Then
             Return frmLogin
         End If
         Return frmCliente
