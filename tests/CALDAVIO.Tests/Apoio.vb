@@ -58,3 +58,61 @@ Module Apoio
     End Sub
 
 End Module
+
+Module Apoio2
+
+    ''' <summary>
+    ''' Chama um tratador de evento privado da tela, como o WinForms faria.
+    ''' </summary>
+    Public Sub Evento(ByVal alvo As Object, ByVal metodo As String, ByVal e As EventArgs)
+        alvo.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(alvo, New Object() {alvo, e})
+    End Sub
+
+    ''' <summary>
+    ''' Executa a ação; cada janela modal (não caixa de mensagem) que ela abrir é entregue a
+    ''' aoAbrir, que deve fechá-la.
+    ''' </summary>
+    Public Function ComDialogo(ByVal acao As Action, ByVal aoAbrir As Action(Of Form)) As List(Of String)
+        Dim tratadas As New HashSet(Of Form)
+        Dim relogio As New Timer With {.Interval = 100}
+        AddHandler relogio.Tick, Sub()
+                                     For Each frm As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                         If frm.Modal AndAlso frm.Visible AndAlso frm.GetType.Name <> "MessageBoxForm" AndAlso tratadas.Add(frm) Then
+                                             aoAbrir(frm)
+                                         End If
+                                     Next
+                                 End Sub
+        relogio.Start()
+        Try
+            Return Mensagens(acao)
+        Finally
+            relogio.Stop()
+            relogio.Dispose()
+        End Try
+    End Function
+
+    'Funcionário logado dos testes das telas
+    Public Function FuncionarioDeTeste() As Integer
+        Dim codigo As Integer = CInt(clsFuncoesGerais.GetCodigo())
+        With New clsFuncionario
+            .CODIGO_FUNC = codigo
+            .CODIGO_CARGO = 1
+            .NOME_FUNC = NomeUnico("Vendedor")
+            .USER_FUNC = NomeUnico("usr")
+            .PASSWORD_FUNC = "abc"
+            .InsertFUNCIONARIO()
+        End With
+        mdlConfiguracao.intCodigo_Func = codigo
+        Return codigo
+    End Function
+
+End Module
+
+Module Apoio3
+    'As instâncias padrão das telas do programa (My.Forms)
+    Public ReadOnly Property Telas() As Global.CALDAVIO.My.MyProject.MyForms
+        Get
+            Return Global.CALDAVIO.My.MyProject.Forms
+        End Get
+    End Property
+End Module
