@@ -81,6 +81,7 @@ Public Class frmCadastroEmpresa
 
     Private Sub frmCadastroEmpresa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Me.PreencheCombo()
         Me.ArrumaTela()
 
         If Operacao = clsFuncoesGerais.Operacao.Alteracao Then
@@ -108,8 +109,8 @@ Public Class frmCadastroEmpresa
                     End If
 
                     ' SelectedValue only matches items that are already bound. This depends on
-                    ' ArrumaTela having run PreencheCombo first; a code missing from the list
-                    ' leaves the combo unselected.
+                    ' PreencheCombo having run first; a code missing from the list leaves the
+                    ' combo unselected.
                     cboSegmento.SelectedValue = rd("CODIGO_SEG")
                     cboTier.SelectedValue = rd("CODIGO_TIER")
                     CboCorporativo.SelectedValue = rd("CODIGO_CORP")
@@ -301,7 +302,6 @@ Public Class frmCadastroEmpresa
     End Sub
 
     Private Sub ArrumaTela()
-        Me.PreencheCombo()
         ' Contacts hang off the company code, which does not exist until the first save, so the
         ' contact buttons stay off during Inclusao.
         If Operacao = clsFuncoesGerais.Operacao.Inclusao Then

@@ -35,8 +35,13 @@ Module Apoio
     End Function
 
     Public Function Clica(ByVal botao As Button, Optional ByVal resposta As DialogResult = DialogResult.OK) As List(Of String)
-        Return Mensagens(Sub() botao.PerformClick(), resposta)
+        Return Mensagens(Sub() Aperta(botao), resposta)
     End Function
+
+    'Clique no botão, ainda que ele esteja numa aba que não está à vista
+    Public Sub Aperta(ByVal botao As Button)
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(botao, New Object() {EventArgs.Empty})
+    End Sub
 
     Public Function NomeUnico(ByVal prefixo As String) As String
         Return prefixo & " " & clsFuncoesGerais.GetCodigo()
