@@ -57,10 +57,13 @@ Module Apoio
         End Try
     End Function
 
-    Public Sub Mostra(ByVal frm As Form)
-        frm.Show()
-        Application.DoEvents()
-    End Sub
+    'Abre a tela; uma mensagem que ela mostre ao abrir é fechada
+    Public Function Mostra(ByVal frm As Form) As List(Of String)
+        Return Mensagens(Sub()
+                             frm.Show()
+                             Application.DoEvents()
+                         End Sub)
+    End Function
 
 End Module
 
@@ -120,4 +123,11 @@ Module Apoio3
             Return Global.CALDAVIO.My.MyProject.Forms
         End Get
     End Property
+End Module
+
+Module Apoio4
+    'Fecha a tela; uma mensagem que a validação mostre ao sair é fechada
+    Public Function Fecha(ByVal frm As Form) As List(Of String)
+        Return Mensagens(Sub() frm.Close())
+    End Function
 End Module
