@@ -152,8 +152,8 @@ Public Class clsCotacao
 
     End Sub
     ''' <summary>
-    ''' Only the columns listed below change. VALOR_COT, DESCONTO_COT and VALORFINAL_COT keep
-    ''' whatever the row already holds.
+    ''' Only the columns listed below change. DESCONTO_COT and VALORFINAL_COT keep whatever the
+    ''' row already holds.
     ''' </summary>
     Public Sub UpdateCOTACAO(ByVal IntCodigo As Integer)
         Dim objBanco As New clsBanco
@@ -166,6 +166,7 @@ Public Class clsCotacao
         ' Unlike InsertCOTACAO, the date here is formatted by the current culture, not by a fixed
         ' pattern.
         strSQL = strSQL & ",DATA_COT= '" & _DATA_COT & "'"
+        strSQL = strSQL & ",VALOR_COT = " & _VALOR_COT
         ' APROVADO_COT and ATUALIZADO are always set to 1, whatever the properties hold.
         strSQL = strSQL & ",APROVADO_COT= " & 1
         strSQL = strSQL & ",ATUALIZADO= " & 1
@@ -197,7 +198,7 @@ Public Class clsCotacao
         strSQL = strSQL & "," & _CODIGO_CONT
         ' The date uses a fixed month-first pattern, so its text does not depend on the machine's
         ' culture.
-        strSQL = strSQL & ",'" & Format(_DATA_COT, "MM/dd/yyyy hh:mm:ss") & "'"
+        strSQL = strSQL & ",'" & Format(_DATA_COT, "MM/dd/yyyy HH:mm:ss") & "'"
         strSQL = strSQL & "," & _VALOR_COT
         strSQL = strSQL & "," & _DESCONTO_COT
         strSQL = strSQL & "," & _VALORFINAL_COT
@@ -211,7 +212,7 @@ Public Class clsCotacao
         strSQL = strSQL & "," & 1
         ' DATAATUALIZACAO comes from the clock at the moment of the insert; the property is not
         ' read.
-        strSQL = strSQL & ",'" & Format(System.DateTime.Now, "MM/dd/yyyy hh:mm:ss") & "'"
+        strSQL = strSQL & ",'" & Format(System.DateTime.Now, "MM/dd/yyyy HH:mm:ss") & "'"
         strSQL = strSQL & ")"
 
         objBanco.ExecutaComando(strSQL.ToString)

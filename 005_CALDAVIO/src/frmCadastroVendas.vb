@@ -114,16 +114,16 @@ Public Class frmCadastroVendas
                         .QTDE_PROD = Convert.ToInt32(nupQtde.Value)
                         .VLUNITARIO_PROD = CInt(txtVlVenda.Text)
 
-                        ' An empty lblCodigoDetalheProjeto means a new detail row. Only this
-                        ' branch reloads gvProduto, and both branches then clear the edit fields.
+                        ' An empty lblCodigoDetalheProjeto means a new detail row. Both branches
+                        ' then reload gvProduto and clear the edit fields.
                         If lblCodigoDetalheProjeto.Text = "" Then
                             .InsertDETALHEPROJETO()
-                            CarregaGridProduto()
                         Else
                             .CODIGO_DETPROJ = CInt(lblCodigoDetalheProjeto.Text)
                             .UpdateDETALHEPROJETO(CInt(lblCodigoDetalheProjeto.Text))
                             MessageBox.Show("Registro alterado com sucesso!", "Aviso")
                         End If
+                        CarregaGridProduto()
                         LimpaProdutos()
 
                     End With
