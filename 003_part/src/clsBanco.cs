@@ -134,8 +134,8 @@ public class clsBanco
 			SqlDataReader dataReader;
 
 			// The reader still needs its open connection, so the connection is not closed here;
-			// whoever reads must close the reader and the connection.
-			dataReader = cmd.ExecuteReader();
+			// closing the reader closes the connection too.
+			dataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection);
 
 			return dataReader;
 
@@ -143,6 +143,7 @@ public class clsBanco
 		}
 		catch (System.Exception Ex)
 		{
+			FechaBanco(Conn);
 			throw Ex;
 		}
 
@@ -168,8 +169,8 @@ public class clsBanco
 			SqlDataReader dataReader;
 
 			// The reader returned from the master catalog likewise keeps its connection open until
-			// the caller closes it.
-			dataReader = cmd.ExecuteReader();
+			// the caller closes the reader.
+			dataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection);
 
 			return dataReader;
 
@@ -177,6 +178,7 @@ public class clsBanco
 		}
 		catch (System.Exception Ex)
 		{
+			FechaBanco(Conn);
 			throw Ex;
 		}
 

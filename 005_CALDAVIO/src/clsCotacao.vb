@@ -166,7 +166,7 @@ Public Class clsCotacao
         ' Unlike InsertCOTACAO, the date here is formatted by the current culture, not by a fixed
         ' pattern.
         strSQL = strSQL & ",DATA_COT= '" & _DATA_COT & "'"
-        strSQL = strSQL & ",VALOR_COT = " & _VALOR_COT
+        strSQL = strSQL & ",VALOR_COT = " & Replace(_VALOR_COT, ",", ".")
         ' APROVADO_COT and ATUALIZADO are always set to 1, whatever the properties hold.
         strSQL = strSQL & ",APROVADO_COT= " & 1
         strSQL = strSQL & ",ATUALIZADO= " & 1
@@ -199,9 +199,9 @@ Public Class clsCotacao
         ' The date uses a fixed month-first pattern, so its text does not depend on the machine's
         ' culture.
         strSQL = strSQL & ",'" & Format(_DATA_COT, "MM/dd/yyyy HH:mm:ss") & "'"
-        strSQL = strSQL & "," & _VALOR_COT
-        strSQL = strSQL & "," & _DESCONTO_COT
-        strSQL = strSQL & "," & _VALORFINAL_COT
+        strSQL = strSQL & "," & Replace(_VALOR_COT, ",", ".")
+        strSQL = strSQL & "," & Replace(_DESCONTO_COT, ",", ".")
+        strSQL = strSQL & "," & Replace(_VALORFINAL_COT, ",", ".")
         ' The Boolean is written as 1 or 0.
         If _APROVADO_COT Then
             strSQL = strSQL & "," & 1

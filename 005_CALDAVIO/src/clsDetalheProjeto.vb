@@ -7,7 +7,7 @@ Public Class clsDetalheProjeto
     Private _CODIGO_PROJ As Long
     Private _CODIGO_PROD As Integer
     Private _QTDE_PROD As Integer
-    Private _VLUNITARIO_PROD As Integer
+    Private _VLUNITARIO_PROD As Single
     Private _CODIGO_UNID As Integer
     Private _ATUALIZADO As Boolean
     Private _DATAATUALIZACAO As Date
@@ -48,11 +48,11 @@ Public Class clsDetalheProjeto
 
         End Set
     End Property
-    Property VLUNITARIO_PROD() As Integer
+    Property VLUNITARIO_PROD() As Single
         Get
             VLUNITARIO_PROD = _VLUNITARIO_PROD
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As Single)
             _VLUNITARIO_PROD = Value
 
         End Set
@@ -145,7 +145,7 @@ Public Class clsDetalheProjeto
         strSQL = strSQL & "CODIGO_PROJ = " & _CODIGO_PROJ
         strSQL = strSQL & ",CODIGO_PROD = " & _CODIGO_PROD
         strSQL = strSQL & ",QTDE_PROD = " & _QTDE_PROD
-        strSQL = strSQL & ",VLUNITARIO_PROD = " & _VLUNITARIO_PROD
+        strSQL = strSQL & ",VLUNITARIO_PROD = " & Replace(_VLUNITARIO_PROD, ",", ".")
         strSQL = strSQL & ",CODIGO_UNID = " & _CODIGO_UNID
         strSQL = strSQL & ",ATUALIZADO= " & 1
         strSQL = strSQL & ",DATAATUALIZACAO= '" & _DATAATUALIZACAO & "'"

@@ -81,6 +81,7 @@ Public Class clsDivisao
         If drLeitorDados.Read Then
             strSQL = drLeitorDados.Item("NOME_DIV").ToString
         End If
+        drLeitorDados.Close()
 
         Return strSQL
 

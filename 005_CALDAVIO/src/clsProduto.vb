@@ -167,11 +167,15 @@ Public Class clsProduto
 
         strSql = "SELECT VALORUNITARIO_PROD FROM TBL_PRODUTO WHERE CODIGO_PROD = " & IntCodigo
         reader = objBanco.RetornaDataReader(strSql.ToString)
-        If reader.Read Then
-            Return reader("VALORUNITARIO_PROD")
-        Else
-            Return 0
-        End If
+        Try
+            If reader.Read Then
+                Return reader("VALORUNITARIO_PROD")
+            Else
+                Return 0
+            End If
+        Finally
+            reader.Close()
+        End Try
 
     End Function
 

@@ -19,7 +19,7 @@ Public Class clsProjeto
 
     Public Property CODIGO_PROJ() As Long
         Get
-            Return clsFuncoesGerais.GetCodigo
+            Return _CODIGO_PROJ
         End Get
         Set(ByVal Value As Long)
             _CODIGO_PROJ = Value

@@ -47,6 +47,7 @@ Public Class frmCadastroContato
                 mskTelefax_Cont.Text = dr.Item("TELEFAX_CONT")
                 mskCelular_CONT.Text = dr.Item("CELULAR_CONT")
             End If
+            dr.Close()
 
         End If
     End Sub

@@ -499,7 +499,7 @@ Partial Class frmCadastroEmpresa
         'mskCNPJFatur_EMP
         '
         Me.mskCNPJFatur_EMP.Location = New System.Drawing.Point(98, 22)
-        Me.mskCNPJFatur_EMP.Mask = "00,000,000/0000-00"
+        Me.mskCNPJFatur_EMP.Mask = "00.000.000/0000-00"
         Me.mskCNPJFatur_EMP.Name = "mskCNPJFatur_EMP"
         Me.mskCNPJFatur_EMP.Size = New System.Drawing.Size(240, 23)
         Me.mskCNPJFatur_EMP.TabIndex = 15

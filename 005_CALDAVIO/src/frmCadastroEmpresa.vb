@@ -296,6 +296,7 @@ Public Class frmCadastroEmpresa
                 End With
 
             End If
+            rd.Close()
 
         End If
 

@@ -108,11 +108,11 @@ Public Class frmCadastroFuncionario
     Private Sub frmCadastroFuncionario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Enter triggers Gravar.
         Me.AcceptButton = btnGravar
+        Dim dr As SqlClient.SqlDataReader = Nothing
         Try
             If _Operacao = clsFuncoesGerais.Operacao.Alteracao Then
                 txtCodigo_FUNC.Text = _Codigo
                 Dim cla As New clsFuncionario
-                Dim dr As SqlClient.SqlDataReader
                 dr = (cla.SelectFuncionariobyCode(_Codigo))
 
                 If dr.Read = True Then
@@ -130,15 +130,15 @@ Public Class frmCadastroFuncionario
                     txtCPF_FUNC.Text = dr("CPF_FUNC") & ""
                     txtDOC1_FUNC.Text = dr("DOC1_FUNC") & ""
                     txtDOC2_FUNC.Text = dr("DOC2_FUNC") & ""
-                    ' Phone boxes are filled only when the column is non-empty, so an empty value
-                    ' leaves the mask blank.
-                    If dr("TELEFONE_FUNC") <> "" Then
+                    ' Phone boxes are filled only when the column is non-empty, so an empty or NULL
+                    ' value leaves the mask blank.
+                    If dr("TELEFONE_FUNC") & "" <> "" Then
                         mskTELEFONE_FUNC.Text = dr("TELEFONE_FUNC")
                     End If
-                    If dr("TELEFAX_FUNC") <> "" Then
+                    If dr("TELEFAX_FUNC") & "" <> "" Then
                         mskTELEFAX_FUNC.Text = dr("TELEFAX_FUNC")
                     End If
-                    If dr("CELULAR_FUNC") <> "" Then
+                    If dr("CELULAR_FUNC") & "" <> "" Then
                         mskCELULAR_FUNC.Text = dr("CELULAR_FUNC")
                     End If
                     txtEMAIL_FUNC.Text = dr("EMAIL_FUNC") & ""
@@ -146,6 +146,9 @@ Public Class frmCadastroFuncionario
             End If
         Catch ex As Exception
             MsgBox("Descrição do Erro : " & Err.Description & vbCrLf & "Erro Nr." & Err.Number)
+        Finally
+            ' Closing the reader also closes its connection.
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Sub
 

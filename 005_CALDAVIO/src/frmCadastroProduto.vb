@@ -73,11 +73,11 @@ Public Class frmCadastroProduto
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnIncluirProduto.Click
 
-        ' Fields are checked in screen order. The first empty one shows its message and gets
-        ' focus.
+        ' Fields are checked in screen order. The first empty one, or a Valor that is not a
+        ' number, shows its message and gets focus.
         If String.IsNullOrEmpty(txtCodigo.Text) = False Then
             If String.IsNullOrEmpty(txtDescricao.Text) = False Then
-                If String.IsNullOrEmpty(txtValor.Text) = False Then
+                If IsNumeric(txtValor.Text) Then
                     If String.IsNullOrEmpty(cboUnidade.Text) = False Then
                         If String.IsNullOrEmpty(cboDivisao.Text) = False Then
                             Dim produto As New clsProduto

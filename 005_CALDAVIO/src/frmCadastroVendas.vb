@@ -112,7 +112,7 @@ Public Class frmCadastroVendas
                         .CODIGO_PROJ = CLng(txtCodigo.Text)
                         .CODIGO_PROD = CInt(txtCodigoProduto.Text)
                         .QTDE_PROD = Convert.ToInt32(nupQtde.Value)
-                        .VLUNITARIO_PROD = CInt(txtVlVenda.Text)
+                        .VLUNITARIO_PROD = CSng(txtVlVenda.Text)
 
                         ' An empty lblCodigoDetalheProjeto means a new detail row. Both branches
                         ' then reload gvProduto and clear the edit fields.
@@ -495,8 +495,13 @@ Public Class frmCadastroVendas
     End Sub
 
     Private Sub btnIncluirCotacao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncluirCotacao.Click
-        ' No field is checked here. txtValorCotacao must hold a number CSng can read, and
+        ' Only the value is checked here: txtValorCotacao must hold a number CSng can read, and
         ' txtCodigo a project code. Every quotation is saved with APROVADO_COT = True.
+        If Not IsNumeric(txtValorCotacao.Text) Then
+            MessageBox.Show("Informe o Valor da Cotação", "Aviso")
+            txtValorCotacao.Focus()
+            Exit Sub
+        End If
         Dim objCot As New clsCotacao
         With objCot
             .CODIGO_PROJ = CLng(txtCodigo.Text)
@@ -672,9 +677,10 @@ Public Class frmCadastroVendas
     ''' <summary>
     ''' Opens the contact form modally for the current company, then refills the combos so a new
     ''' contact can be picked. Refilling clears the selections in the contact, OPP, CheckMate and
-    ''' competitor combos.
+    ''' competitor combos; the project type is put back.
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim objTipo As Object = cboTipo.SelectedValue
         Dim objCont As New frmCadastroContato
         With objCont
             .txtNome_Emp.Text = txtEmpresa.Text
@@ -683,6 +689,7 @@ Public Class frmCadastroVendas
             .ShowDialog()
         End With
         PreencheCombo()
+        cboTipo.SelectedValue = objTipo
     End Sub
 
     Dim strProduto As String = ""

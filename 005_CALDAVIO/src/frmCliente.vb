@@ -50,9 +50,9 @@ Public Class frmCliente
                                 strCelularCliente = mskCelular.Text
                                 strConfig.Append("[Usuario]      :" & txtUsuario.Text & vbNewLine)
                                 strUserCliente = txtUsuario.Text
-                                strConfig.Append("[Senha]        :" & txtSenha.Text & vbNewLine)
+                                strConfig.Append("[Senha]        :" & ResumoSenha(txtSenha.Text) & vbNewLine)
                                 strSenhaCliente = txtSenha.Text
-                                strConfig.Append("[ConfirmaSenha]:" & txtConfirmaSenha.Text & vbNewLine)
+                                strConfig.Append("[ConfirmaSenha]:" & ResumoSenha(txtConfirmaSenha.Text) & vbNewLine)
                                 strConfirmaSenhaCliente = txtConfirmaSenha.Text
                                 Dim sw1 As New StreamWriter(My.Application.Info.DirectoryPath.Replace("\bin\Debug", "") & "\config.txt")
                                 sw1.WriteLine(strConfig)

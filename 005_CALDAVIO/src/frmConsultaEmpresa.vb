@@ -57,10 +57,12 @@ Public Class frmConsultaEmpresa
     End Sub
 
     ''' <summary>
-    ''' Clicking any cell opens the edit form for the current row.
+    ''' Clicking any cell of a row opens the edit form for that row; a header click opens nothing.
     ''' </summary>
     Private Sub gvPesquisa_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvPesquisa.CellClick
-        Call Alterar()
+        If e.RowIndex >= 0 Then
+            Call Alterar()
+        End If
     End Sub
     Private Sub Alterar()
         If Me.gvPesquisa.RowCount >= 1 Then

@@ -81,7 +81,10 @@ Public Class frmConsultaFuncionario
 
 #Region "Evento CellClick grid"
     Private Sub gdPesquisa_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvPesquisa.CellClick
-        Alterar()
+        ' A click on a column header (RowIndex -1) opens nothing.
+        If e.RowIndex >= 0 Then
+            Alterar()
+        End If
     End Sub
 #End Region
 

@@ -63,6 +63,7 @@ Public Class frmConsultaVendas
 
                 tvProduto.Nodes(rootNode.Index).Nodes(nodeDivisao.Index).Nodes.Add(nodeProjeto)
             Loop
+            oDataReaderProjeto.Close()
 
             ' Every division gets a trailing "Novo...." node, even when it has no projects, so a
             ' first project can always be created.
@@ -77,6 +78,7 @@ Public Class frmConsultaVendas
             tvProduto.Nodes(rootNode.Index).Nodes(nodeDivisao.Index).Nodes.Add(nodeProjeto)
 
         End While
+        oDataReaderDivisao.Close()
 
         tvProduto.EndUpdate()
         tvProduto.ExpandAll()

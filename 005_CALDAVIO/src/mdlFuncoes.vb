@@ -12,4 +12,14 @@ Module mdlFuncoes
         Return 0
     End Function
 
+    ''' <summary>
+    ''' O que o config.txt guarda no lugar da senha: "sal:resumo" em Base64, PBKDF2 com SHA-256 e
+    ''' um sal aleatório a cada chamada.
+    ''' </summary>
+    Public Function ResumoSenha(ByVal strSenha As String) As String
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes(strSenha, 16, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(pbkdf2.Salt) & ":" & Convert.ToBase64String(pbkdf2.GetBytes(32))
+        End Using
+    End Function
+
 End Module

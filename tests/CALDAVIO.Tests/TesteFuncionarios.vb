@@ -47,9 +47,10 @@ Public Class TesteFuncionarios
         Dim codigo As Integer = CInt(Valor("SELECT CODIGO_FUNC FROM TBL_FUNCIONARIO WHERE NOME_FUNC = '" & nome & "'"))
         Assert.Contains(Telas.frmConsultaFuncionario.gvPesquisa.Rows.Cast(Of DataGridViewRow), Function(l) CStr(l.Cells(2).Value) = nome)
 
-        Call New clsBanco().ExecutaComando("UPDATE TBL_FUNCIONARIO SET USER_FUNC = 'carlos', PASSWORD_FUNC = 'x1' WHERE CODIGO_FUNC = " & codigo)
+        Call New clsBanco().ExecutaComando("UPDATE TBL_FUNCIONARIO SET USER_FUNC = 'carlos', PASSWORD_FUNC = 'x1', TELEFAX_FUNC = NULL, EMAIL_FUNC = 'carlos@caldas.com' WHERE CODIGO_FUNC = " & codigo)
         Dim edicao As New frmCadastroFuncionario With {.Operacao = clsFuncoesGerais.Operacao.Alteracao, .Codigo = codigo, .MdiParent = principal}
-        Mostra(edicao)
+        Assert.Empty(Mostra(edicao))
+        Assert.Equal("carlos@caldas.com", edicao.txtEMAIL_FUNC.Text)
         Assert.Equal(nome, edicao.txtNOME_FUNC.Text)
         Assert.Equal("Recife", edicao.txtCIDADE_FUNC.Text)
         Assert.Equal("529.982.247-25", edicao.txtCPF_FUNC.Text)

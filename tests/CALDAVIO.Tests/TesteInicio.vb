@@ -54,6 +54,7 @@ Public Class TesteInicio
             Dim config As String = File.ReadAllText(mdlConfiguracao.ArquivoConfig())
             Assert.Contains("[Cliente]:Alfa Vendas Ltda", config)
             Assert.Contains("[Usuario]      :" & usuario, config)
+            Assert.DoesNotContain("s3nha", config)
             Assert.Equal(4, CInt(Valor("SELECT CODIGO_CARGO FROM TBL_FUNCIONARIO WHERE USER_FUNC = '" & usuario & "'")))
             Assert.Equal("Maria Dona", Valor("SELECT NOME_FUNC FROM TBL_FUNCIONARIO WHERE USER_FUNC = '" & usuario & "'"))
             Assert.True(Telas.frmLogin.Visible)

@@ -116,12 +116,12 @@ Public Class TesteVendas
 
         Assert.Equal({"Informe o Valor de Venda"}, Clica(frm.btnIncluiProduto))
         frm.nupQtde.Value = 3
-        frm.txtVlVenda.Text = "1200"
+        frm.txtVlVenda.Text = "1200.5"
         Evento(frm, "txtVlVenda_LostFocus", EventArgs.Empty)
-        Assert.Equal(FormatCurrency(3600), frm.txtSoma.Text)
+        Assert.Equal(FormatCurrency(3601.5), frm.txtSoma.Text)
         Assert.Empty(Clica(frm.btnIncluiProduto))
         Assert.Equal(1, frm.gvProduto.RowCount)
-        Assert.Equal({"Motor 10cv", "3", "1200"}, {CStr(frm.gvProduto.Rows(0).Cells(2).Value), CStr(frm.gvProduto.Rows(0).Cells(3).Value), CStr(frm.gvProduto.Rows(0).Cells(4).Value)})
+        Assert.Equal({"Motor 10cv", "3", "1200.5"}, {CStr(frm.gvProduto.Rows(0).Cells(2).Value), CStr(frm.gvProduto.Rows(0).Cells(3).Value), CStr(frm.gvProduto.Rows(0).Cells(4).Value)})
         Assert.Equal("", frm.txtProduto.Text)
 
         frm.gvProduto.CurrentCell = frm.gvProduto.Rows(0).Cells(2)
@@ -180,6 +180,8 @@ Public Class TesteVendas
                        Aperta(novo.btnGravar)
                    End Sub)
         Assert.Contains(frm.cboContato.Items.Cast(Of DataRowView), Function(l) l("NOME_CONT").Equals("Rafael"))
+        Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnGravar))
+        Assert.Equal(3, CInt(Valor("SELECT CODIGO_TIPO FROM TBL_PROJETO WHERE CODIGO_PROJ = " & frm.txtCodigo.Text)))
         Fecha(frm)
     End Sub
 
@@ -216,9 +218,17 @@ Public Class TesteVendas
         frm.TabControl1.SelectedTab = frm.TabPage4
         frm.txtCodigoRefCotacao.Text = "COT-1"
         frm.dtDataCotacao.Value = #7/1/2026 3:40:00 PM#
-        frm.txtValorCotacao.Text = "2500.5"
-        Evento(frm, "txtValorCotacao_LostFocus", EventArgs.Empty)
-        Assert.Empty(Clica(frm.btnIncluirCotacao))
+        Assert.Equal({"Informe o Valor da Cotação"}, Clica(frm.btnIncluirCotacao))
+        'Valor com centavos numa máquina em português (vírgula decimal)
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Try
+            frm.txtValorCotacao.Text = "2500,5"
+            Evento(frm, "txtValorCotacao_LostFocus", EventArgs.Empty)
+            Assert.Empty(Clica(frm.btnIncluirCotacao))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
         Assert.Equal({"Referência", "Data", "Valor"}, frm.gvCotacao.Columns.Cast(Of DataGridViewColumn).Skip(1).Select(Function(c) c.HeaderText))
         Assert.Equal("COT-1", frm.gvCotacao.Rows(0).Cells(1).Value)
         Assert.Equal(#7/1/2026 3:40:00 PM#, frm.gvCotacao.Rows(0).Cells(2).Value)
