@@ -10,7 +10,7 @@ if [ "${1:-}" = "--data" ]; then data=$2; shift 2; fi
 [ -n "$data" ] || data=$(mktemp -d)
 port=${STANDIN_PORT:-14330}
 dotnet build -nologo -v q -c Release "$top/stubs/SqlServerStandIn" >/dev/null
-dotnet "$top/stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll" "$port" "$data" "$top/005_CALDAVIO/sql/CALDAVIO.sql" &
+dotnet "$top/stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll" "$port" "$data" "$top/CALDAVIO/sql/CALDAVIO.sql" &
 standin=$!
 trap 'kill $standin 2>/dev/null || true' EXIT
 for _ in $(seq 1 100); do
