@@ -36,12 +36,12 @@ Public Class frmCadastroDivisao
         End With
     End Sub
 
-    Private Sub frmCadastroRegiao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCadastroDivisao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Carregagrid()
         LimpaControle()
     End Sub
 
-    Private Sub gvRegiao_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvDivisao.CellClick
+    Private Sub gvDivisao_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvDivisao.CellClick
         ' An empty grid has no current row to read.
         If gvDivisao.RowCount < 1 Then
             Exit Sub

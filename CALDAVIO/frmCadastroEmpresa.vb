@@ -317,10 +317,10 @@ Public Class frmCadastroEmpresa
     End Sub
 
     ''' <summary>
-    ''' This handles btnGravar. The name is checked first, then corporativo, segmento, região and
-    ''' tier; the first missing one gets the focus and nothing is saved.
+    ''' The name is checked first, then corporativo, segmento, região and tier; the first missing
+    ''' one gets the focus and nothing is saved.
     ''' </summary>
-    Private Sub btnNovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
+    Private Sub btnGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
 
         If Me.txtNOME_EMP.Text <> "" Then
 

@@ -71,7 +71,7 @@ Public Class frmCadastroProduto
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnIncluirProduto.Click
+    Private Sub btnIncluirProduto_Click(sender As Object, e As EventArgs) Handles btnIncluirProduto.Click
 
         ' Fields are checked in screen order. The first empty one, or a Valor that is not a
         ' number, shows its message and gets focus.

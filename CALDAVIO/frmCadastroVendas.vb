@@ -219,11 +219,11 @@ Public Class frmCadastroVendas
     ''' gvProdutos lies over the equipment edit fields on TabPage1. Clicks on the form, the tab
     ''' control, the tab page or GroupBox1 hide it.
     ''' </summary>
-    Private Sub frmProdutos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub frmCadastroVendas_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         gvProdutos.Visible = False
     End Sub
 
-    Private Sub frmProdutos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCadastroVendas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PreencheCombo()
         ' The next-contact date defaults to one week after today; opening on the 10th gives the
         ' 17th. LimpaHistorico restores the same default.
@@ -561,10 +561,7 @@ Public Class frmCadastroVendas
         End If
     End Sub
 
-    ''' <summary>
-    ''' Wired to btnNovoCotacao; Button1 is handled by Button1_Click_1.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNovoCotacao.Click
+    Private Sub btnNovoCotacao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNovoCotacao.Click
         LimpaCotacao()
     End Sub
 
@@ -647,10 +644,9 @@ Public Class frmCadastroVendas
     End Sub
 
     ''' <summary>
-    ''' This handler saves the project on btnGravar. An empty txtCodigo means the project has not
-    ''' been inserted yet.
+    ''' Saves the project. An empty txtCodigo means the project has not been inserted yet.
     ''' </summary>
-    Private Sub btnNovo_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
+    Private Sub btnGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
         Dim objProj As New clsProjeto
         With objProj
             .CODIGO_EMP = CLng(txtCodigoEmp.Text)

@@ -3,7 +3,7 @@ Imports System.IO
 Public Class frmCliente
     Inherits frmCadastro
 
-    Private Sub btnNovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
+    Private Sub btnGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGravar.Click
         Dim strConfig As New StringBuilder
 
         If Not String.IsNullOrEmpty(txtCliente.Text) Then

@@ -80,7 +80,7 @@ Public Class frmConsultaFuncionario
 #End Region
 
 #Region "Evento CellClick grid"
-    Private Sub gdPesquisa_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvPesquisa.CellClick
+    Private Sub gvPesquisa_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gvPesquisa.CellClick
         ' A click on a column header (RowIndex -1) opens nothing.
         If e.RowIndex >= 0 Then
             Alterar()

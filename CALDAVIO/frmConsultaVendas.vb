@@ -97,7 +97,7 @@ Public Class frmConsultaVendas
 
     End Sub
 
-    Private Sub frmTreeViewProduto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConsultaVendas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.PreencheComboEmpresa()
 

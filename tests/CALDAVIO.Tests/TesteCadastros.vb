@@ -75,17 +75,17 @@ Public Class TesteCadastros
         Assert.Equal("Divisão", frm.gvDivisao.Columns(1).HeaderText)
 
         frm.gvDivisao.CurrentCell = linha.Cells(1)
-        Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
+        Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         Assert.Equal(nome, frm.txtDescricao.Text)
         Aperta(frm.Button3)
         Assert.Equal("", frm.txtDescricao.Text)
-        Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
+        Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         frm.txtDescricao.Text = nome & " Inox"
         Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnIncluirProduto))
         linha = frm.gvDivisao.Rows.Cast(Of DataGridViewRow).Single(Function(l) CStr(l.Cells(1).Value) = nome & " Inox")
 
         frm.gvDivisao.CurrentCell = linha.Cells(1)
-        Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
+        Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         Assert.Empty(Clica(frm.btnExcluirProduto))
         Assert.DoesNotContain(frm.gvDivisao.Rows.Cast(Of DataGridViewRow), Function(l) CStr(l.Cells(1).Value).StartsWith(nome))
         Aperta(frm.btnSair)
