@@ -20,8 +20,8 @@ Partial Class frmCadastroDivisao
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroDivisao))
-        Me.btnIncluirProduto = New System.Windows.Forms.Button()
-        Me.btnExcluirProduto = New System.Windows.Forms.Button()
+        Me.btnIncluirDivisao = New System.Windows.Forms.Button()
+        Me.btnExcluirDivisao = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.lblCodigo = New System.Windows.Forms.Label()
         Me.gvDivisao = New System.Windows.Forms.DataGridView()
@@ -33,8 +33,8 @@ Partial Class frmCadastroDivisao
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.btnIncluirProduto)
-        Me.GroupBox1.Controls.Add(Me.btnExcluirProduto)
+        Me.GroupBox1.Controls.Add(Me.btnIncluirDivisao)
+        Me.GroupBox1.Controls.Add(Me.btnExcluirDivisao)
         Me.GroupBox1.Controls.Add(Me.Button3)
         Me.GroupBox1.Controls.Add(Me.lblCodigo)
         Me.GroupBox1.Controls.Add(Me.gvDivisao)
@@ -50,25 +50,25 @@ Partial Class frmCadastroDivisao
         '
         Me.btnSair.Location = New System.Drawing.Point(589, 395)
         '
-        'btnIncluirProduto
+        'btnIncluirDivisao
         '
-        Me.btnIncluirProduto.Image = CType(resources.GetObject("btnIncluirProduto.Image"), System.Drawing.Image)
-        Me.btnIncluirProduto.Location = New System.Drawing.Point(502, 54)
-        Me.btnIncluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.btnIncluirProduto.Name = "btnIncluirProduto"
-        Me.btnIncluirProduto.Size = New System.Drawing.Size(52, 41)
-        Me.btnIncluirProduto.TabIndex = 25
-        Me.btnIncluirProduto.UseVisualStyleBackColor = True
+        Me.btnIncluirDivisao.Image = CType(resources.GetObject("btnIncluirDivisao.Image"), System.Drawing.Image)
+        Me.btnIncluirDivisao.Location = New System.Drawing.Point(502, 54)
+        Me.btnIncluirDivisao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnIncluirDivisao.Name = "btnIncluirDivisao"
+        Me.btnIncluirDivisao.Size = New System.Drawing.Size(52, 41)
+        Me.btnIncluirDivisao.TabIndex = 25
+        Me.btnIncluirDivisao.UseVisualStyleBackColor = True
         '
-        'btnExcluirProduto
+        'btnExcluirDivisao
         '
-        Me.btnExcluirProduto.Image = CType(resources.GetObject("btnExcluirProduto.Image"), System.Drawing.Image)
-        Me.btnExcluirProduto.Location = New System.Drawing.Point(560, 54)
-        Me.btnExcluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.btnExcluirProduto.Name = "btnExcluirProduto"
-        Me.btnExcluirProduto.Size = New System.Drawing.Size(52, 41)
-        Me.btnExcluirProduto.TabIndex = 24
-        Me.btnExcluirProduto.UseVisualStyleBackColor = True
+        Me.btnExcluirDivisao.Image = CType(resources.GetObject("btnExcluirDivisao.Image"), System.Drawing.Image)
+        Me.btnExcluirDivisao.Location = New System.Drawing.Point(560, 54)
+        Me.btnExcluirDivisao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnExcluirDivisao.Name = "btnExcluirDivisao"
+        Me.btnExcluirDivisao.Size = New System.Drawing.Size(52, 41)
+        Me.btnExcluirDivisao.TabIndex = 24
+        Me.btnExcluirDivisao.UseVisualStyleBackColor = True
         '
         'Button3
         '
@@ -132,8 +132,8 @@ Partial Class frmCadastroDivisao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents btnIncluirProduto As System.Windows.Forms.Button
-    Friend WithEvents btnExcluirProduto As System.Windows.Forms.Button
+    Friend WithEvents btnIncluirDivisao As System.Windows.Forms.Button
+    Friend WithEvents btnExcluirDivisao As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents lblCodigo As System.Windows.Forms.Label
     Friend WithEvents gvDivisao As System.Windows.Forms.DataGridView

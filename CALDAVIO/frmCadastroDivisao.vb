@@ -1,5 +1,5 @@
 Public Class frmCadastroDivisao
-    Private Sub btnIncluirProduto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncluirProduto.Click
+    Private Sub btnIncluirDivisao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncluirDivisao.Click
         If Not String.IsNullOrEmpty(txtDescricao.Text) Then
             With New clsDivisao
                 .NOME_DIV = txtDescricao.Text
@@ -52,7 +52,7 @@ Public Class frmCadastroDivisao
         lblCodigo.Text = CStr(gvDivisao.CurrentRow.Cells(0).Value)
     End Sub
 
-    Private Sub btnExcluirProduto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcluirProduto.Click
+    Private Sub btnExcluirDivisao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcluirDivisao.Click
         If Not String.IsNullOrEmpty(lblCodigo.Text) Then
             Dim objdivisao As New clsDivisao
             objdivisao.DeleteDIVISAO(CInt(lblCodigo.Text))

@@ -24,8 +24,8 @@ Partial Class frmCadastroRegiao
         Me.gvRegiao = New System.Windows.Forms.DataGridView
         Me.txtDescricao = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.btnIncluirProduto = New System.Windows.Forms.Button
-        Me.btnExcluirProduto = New System.Windows.Forms.Button
+        Me.btnIncluirRegiao = New System.Windows.Forms.Button
+        Me.btnExcluirRegiao = New System.Windows.Forms.Button
         Me.lblCodigo = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         CType(Me.gvRegiao, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -33,8 +33,8 @@ Partial Class frmCadastroRegiao
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.btnIncluirProduto)
-        Me.GroupBox1.Controls.Add(Me.btnExcluirProduto)
+        Me.GroupBox1.Controls.Add(Me.btnIncluirRegiao)
+        Me.GroupBox1.Controls.Add(Me.btnExcluirRegiao)
         Me.GroupBox1.Controls.Add(Me.Button3)
         Me.GroupBox1.Controls.Add(Me.lblCodigo)
         Me.GroupBox1.Controls.Add(Me.gvRegiao)
@@ -91,25 +91,25 @@ Partial Class frmCadastroRegiao
         Me.Label2.TabIndex = 13
         Me.Label2.Text = "Descrição :"
         '
-        'btnIncluirProduto
+        'btnIncluirRegiao
         '
-        Me.btnIncluirProduto.Image = CType(resources.GetObject("btnIncluirProduto.Image"), System.Drawing.Image)
-        Me.btnIncluirProduto.Location = New System.Drawing.Point(505, 53)
-        Me.btnIncluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.btnIncluirProduto.Name = "btnIncluirProduto"
-        Me.btnIncluirProduto.Size = New System.Drawing.Size(52, 41)
-        Me.btnIncluirProduto.TabIndex = 18
-        Me.btnIncluirProduto.UseVisualStyleBackColor = True
+        Me.btnIncluirRegiao.Image = CType(resources.GetObject("btnIncluirRegiao.Image"), System.Drawing.Image)
+        Me.btnIncluirRegiao.Location = New System.Drawing.Point(505, 53)
+        Me.btnIncluirRegiao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnIncluirRegiao.Name = "btnIncluirRegiao"
+        Me.btnIncluirRegiao.Size = New System.Drawing.Size(52, 41)
+        Me.btnIncluirRegiao.TabIndex = 18
+        Me.btnIncluirRegiao.UseVisualStyleBackColor = True
         '
-        'btnExcluirProduto
+        'btnExcluirRegiao
         '
-        Me.btnExcluirProduto.Image = CType(resources.GetObject("btnExcluirProduto.Image"), System.Drawing.Image)
-        Me.btnExcluirProduto.Location = New System.Drawing.Point(563, 53)
-        Me.btnExcluirProduto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.btnExcluirProduto.Name = "btnExcluirProduto"
-        Me.btnExcluirProduto.Size = New System.Drawing.Size(52, 41)
-        Me.btnExcluirProduto.TabIndex = 17
-        Me.btnExcluirProduto.UseVisualStyleBackColor = True
+        Me.btnExcluirRegiao.Image = CType(resources.GetObject("btnExcluirRegiao.Image"), System.Drawing.Image)
+        Me.btnExcluirRegiao.Location = New System.Drawing.Point(563, 53)
+        Me.btnExcluirRegiao.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnExcluirRegiao.Name = "btnExcluirRegiao"
+        Me.btnExcluirRegiao.Size = New System.Drawing.Size(52, 41)
+        Me.btnExcluirRegiao.TabIndex = 17
+        Me.btnExcluirRegiao.UseVisualStyleBackColor = True
         '
         'lblCodigo
         '
@@ -136,8 +136,8 @@ Partial Class frmCadastroRegiao
     Friend WithEvents gvRegiao As System.Windows.Forms.DataGridView
     Friend WithEvents txtDescricao As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents btnIncluirProduto As System.Windows.Forms.Button
-    Friend WithEvents btnExcluirProduto As System.Windows.Forms.Button
+    Friend WithEvents btnIncluirRegiao As System.Windows.Forms.Button
+    Friend WithEvents btnExcluirRegiao As System.Windows.Forms.Button
     Friend WithEvents lblCodigo As System.Windows.Forms.Label
 
 End Class

@@ -2,7 +2,7 @@ Imports clsBanco
 
 Public Class frmCadastroRegiao
 
-    Private Sub btnIncluirProduto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncluirProduto.Click
+    Private Sub btnIncluirRegiao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncluirRegiao.Click
         If Not String.IsNullOrEmpty(txtDescricao.Text) Then
             Dim obj As clsRegiao = New clsRegiao
             With obj
@@ -50,7 +50,7 @@ Public Class frmCadastroRegiao
         lblCodigo.Text = CStr(gvRegiao.CurrentRow.Cells(0).Value)
     End Sub
 
-    Private Sub btnExcluirProduto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcluirProduto.Click
+    Private Sub btnExcluirRegiao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcluirRegiao.Click
         If Not String.IsNullOrEmpty(lblCodigo.Text) Then
             Dim obj As clsRegiao = New clsRegiao
             obj.DeleteREGIAO(CInt(lblCodigo.Text))

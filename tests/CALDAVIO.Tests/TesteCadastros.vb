@@ -65,11 +65,11 @@ Public Class TesteCadastros
     Public Sub Divisao_IncluiRenomeiaExcluiLimpa()
         Dim frm As New frmCadastroDivisao
         Mostra(frm)
-        Assert.Equal({"Defina o nome da Divisão"}, Clica(frm.btnIncluirProduto))
-        Assert.Equal({"Defina um registro para exclusão!"}, Clica(frm.btnExcluirProduto))
+        Assert.Equal({"Defina o nome da Divisão"}, Clica(frm.btnIncluirDivisao))
+        Assert.Equal({"Defina um registro para exclusão!"}, Clica(frm.btnExcluirDivisao))
         Dim nome As String = NomeUnico("Válvulas")
         frm.txtDescricao.Text = nome
-        Assert.Equal({"Registro gravado com sucesso!"}, Clica(frm.btnIncluirProduto))
+        Assert.Equal({"Registro gravado com sucesso!"}, Clica(frm.btnIncluirDivisao))
         Assert.Equal("", frm.txtDescricao.Text)
         Dim linha As DataGridViewRow = frm.gvDivisao.Rows.Cast(Of DataGridViewRow).Single(Function(l) CStr(l.Cells(1).Value) = nome)
         Assert.Equal("Divisão", frm.gvDivisao.Columns(1).HeaderText)
@@ -81,12 +81,12 @@ Public Class TesteCadastros
         Assert.Equal("", frm.txtDescricao.Text)
         Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         frm.txtDescricao.Text = nome & " Inox"
-        Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnIncluirProduto))
+        Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnIncluirDivisao))
         linha = frm.gvDivisao.Rows.Cast(Of DataGridViewRow).Single(Function(l) CStr(l.Cells(1).Value) = nome & " Inox")
 
         frm.gvDivisao.CurrentCell = linha.Cells(1)
         Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
-        Assert.Empty(Clica(frm.btnExcluirProduto))
+        Assert.Empty(Clica(frm.btnExcluirDivisao))
         Assert.DoesNotContain(frm.gvDivisao.Rows.Cast(Of DataGridViewRow), Function(l) CStr(l.Cells(1).Value).StartsWith(nome))
         Aperta(frm.btnSair)
         Assert.True(frm.IsDisposed)
@@ -96,17 +96,17 @@ Public Class TesteCadastros
     Public Sub Regiao_IncluiRenomeiaExcluiLimpa()
         Dim frm As New frmCadastroRegiao
         Mostra(frm)
-        Assert.Equal({"Defina o nome da Região"}, Clica(frm.btnIncluirProduto))
+        Assert.Equal({"Defina o nome da Região"}, Clica(frm.btnIncluirRegiao))
         Dim nome As String = NomeUnico("Nordeste")
         frm.txtDescricao.Text = nome
-        Assert.Equal({"Registro gravado com sucesso!"}, Clica(frm.btnIncluirProduto))
+        Assert.Equal({"Registro gravado com sucesso!"}, Clica(frm.btnIncluirRegiao))
         Dim linha As DataGridViewRow = frm.gvRegiao.Rows.Cast(Of DataGridViewRow).Single(Function(l) CStr(l.Cells(1).Value) = nome)
         Assert.Equal("Região", frm.gvRegiao.Columns(1).HeaderText)
 
         frm.gvRegiao.CurrentCell = linha.Cells(1)
         Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         frm.txtDescricao.Text = nome & " Sul"
-        Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnIncluirProduto))
+        Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnIncluirRegiao))
         linha = frm.gvRegiao.Rows.Cast(Of DataGridViewRow).Single(Function(l) CStr(l.Cells(1).Value) = nome & " Sul")
 
         frm.gvRegiao.CurrentCell = linha.Cells(1)
@@ -114,7 +114,7 @@ Public Class TesteCadastros
         Aperta(frm.Button3)
         Assert.Equal("", frm.txtDescricao.Text)
         Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
-        Clica(frm.btnExcluirProduto)
+        Clica(frm.btnExcluirRegiao)
         Assert.DoesNotContain(frm.gvRegiao.Rows.Cast(Of DataGridViewRow), Function(l) CStr(l.Cells(1).Value).StartsWith(nome))
         Aperta(frm.btnSair)
         Assert.True(frm.IsDisposed)
