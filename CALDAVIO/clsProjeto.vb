@@ -144,7 +144,7 @@ Public Class clsProjeto
     Public Sub DeletePROJETO(ByVal IntCodigo As Long)
         Dim objBanco As New clsBanco
         Dim strSql As String = "DELETE FROM TBL_PROJETO"
-        strSql = strSql & " WHERE CODIGO_PROJ  =  " & (IntCodigo)
+        strSql = strSql & " WHERE CODIGO_PROJ  =  " & IntCodigo
 
         objBanco.ExecutaComando(strSql.ToString)
     End Sub

@@ -112,8 +112,8 @@ Public Class frmCadastroFuncionario
         Try
             If _Operacao = clsFuncoesGerais.Operacao.Alteracao Then
                 txtCodigo_FUNC.Text = _Codigo
-                Dim cla As New clsFuncionario
-                dr = (cla.SelectFuncionariobyCode(_Codigo))
+                Dim objFuncionario As New clsFuncionario
+                dr = objFuncionario.SelectFuncionariobyCode(_Codigo)
 
                 If dr.Read = True Then
                     txtNOME_FUNC.Text = dr("NOME_FUNC")
@@ -158,8 +158,8 @@ Public Class frmCadastroFuncionario
             txtNOME_FUNC.Focus()
         Else
             ErrError.SetError(txtNOME_FUNC, "")
-            Dim stl As New clsFuncionario
-            With stl
+            Dim objFuncionario As New clsFuncionario
+            With objFuncionario
                 .CODIGO_FUNC = clsFuncoesGerais.GetCodigo()
                 .NOME_FUNC = txtNOME_FUNC.Text
                 .ENDERECO_FUNC = txtENDERECO_FUNC.Text & ""
@@ -184,7 +184,7 @@ Public Class frmCadastroFuncionario
 
             If _Operacao = clsFuncoesGerais.Operacao.Inclusao Then
                 Try
-                    stl.InsertFUNCIONARIO()
+                    objFuncionario.InsertFUNCIONARIO()
                     MessageBox.Show("Registro gravado com sucesso!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Close()
                     ' The list is refreshed after this form closes. On failure the form stays open
@@ -197,8 +197,8 @@ Public Class frmCadastroFuncionario
                 Try
                     ' On update the code from GetCodigo is replaced, so the existing record keeps
                     ' its key.
-                    stl.CODIGO_FUNC = _Codigo
-                    stl.UpdateFUNCIONARIO(_Codigo)
+                    objFuncionario.CODIGO_FUNC = _Codigo
+                    objFuncionario.UpdateFUNCIONARIO(_Codigo)
                     MessageBox.Show("Registro alterado com sucesso!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Close()
                     frmConsultaFuncionario.Carregagrid()

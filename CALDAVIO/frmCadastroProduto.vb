@@ -51,12 +51,12 @@ Public Class frmCadastroProduto
     End Sub
 
     Private Sub txtValor_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtValor.KeyPress
-        Dim KeyAscii2 As Short = Asc(e.KeyChar)
+        Dim tecla As Short = Asc(e.KeyChar)
 
-        KeyAscii2 = SoNumeros(KeyAscii2)
+        tecla = SoNumeros(tecla)
 
         ' A zero back from SoNumeros means the key is rejected and never reaches the box.
-        If KeyAscii2 = 0 Then
+        If tecla = 0 Then
             e.Handled = True
         End If
     End Sub

@@ -235,9 +235,9 @@ Public Class frmCadastroVendas
     End Sub
 
     Private Sub CarregaGridProdutoConsulta()
-        Dim objEmp As New clsProduto
+        Dim objProduto As New clsProduto
         Dim ds As DataSet
-        ds = objEmp.SelectProdutoforGridConsulta(CODIGO_DIV)
+        ds = objProduto.SelectProdutoforGridConsulta(CODIGO_DIV)
         With gvProdutos
             .Visible = True
             .DataSource = ds.Tables(0)

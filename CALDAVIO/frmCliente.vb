@@ -39,7 +39,7 @@ Public Class frmCliente
                                 strConfig.Append("[IE]           :" & txtIE.Text & vbNewLine)
                                 strIECliente = txtIE.Text
                                 strConfig.Append("[IM]           :" & txtIM.Text & vbNewLine)
-                                strIMCliente = (txtIM.Text)
+                                strIMCliente = txtIM.Text
                                 strConfig.Append("[Contato]      :" & txtContato.Text & vbNewLine)
                                 strNomeUser = txtContato.Text
                                 strConfig.Append("[Email]        :" & txtEmail.Text & vbNewLine)

@@ -14,8 +14,8 @@ Public Class frmConsultaFuncionario
 #Region "Carrega grid"
     Sub Carregagrid()
         Try
-            Dim cCliente As New clsFuncionario
-            gvPesquisa.DataSource = cCliente.SelectFUNCIONARIOFORgrid(txtPesquisa.Text).Tables(0)
+            Dim cFuncionario As New clsFuncionario
+            gvPesquisa.DataSource = cFuncionario.SelectFUNCIONARIOFORgrid(txtPesquisa.Text).Tables(0)
             gvPesquisa.Columns(1).HeaderText = "Cargo"
             gvPesquisa.Columns(2).HeaderText = "Funcionário"
             gvPesquisa.Columns(3).HeaderText = "Cidade"

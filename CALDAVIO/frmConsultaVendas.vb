@@ -1,7 +1,7 @@
 Public Class frmConsultaVendas
 
     Dim strCodigo As String
-    Dim strCodigoInt As String
+    Dim strCodigoDivisao As String
 
     Private Sub btnSair_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSair.Click
         Me.Close()
@@ -116,11 +116,11 @@ Public Class frmConsultaVendas
         Select Case strCodigo
             Case "P"
 
-                strCodigoInt = clsFuncoesGerais.RetornaDivisao(e.Node.Tag)
+                strCodigoDivisao = clsFuncoesGerais.RetornaDivisao(e.Node.Tag)
                 strCodigo = clsFuncoesGerais.RetornaCodigoProjeto(e.Node.Tag)
 
                 With New frmCadastroVendas
-                    .CODIGO_DIV = strCodigoInt
+                    .CODIGO_DIV = strCodigoDivisao
                     .Codigo_Proj = strCodigo
                     .txtCodigo.Text = strCodigo
                     .txtCodigoEmp.Text = cboEmpresa.SelectedValue
