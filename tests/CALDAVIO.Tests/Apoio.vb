@@ -3,8 +3,9 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Apoio dos testes: as caixas de mensagem que as telas abrem são lidas e respondidas, para que o
-''' teste não pare nelas; nomes únicos para os registros; leitura direta de um valor do banco.
+''' Apoio dos testes: as caixas de mensagem e as janelas modais que as telas abrem são lidas e
+''' respondidas, para que o teste não pare nelas; cliques e eventos das telas; nomes únicos para os
+''' registros; leitura direta de um valor do banco; o funcionário logado dos testes.
 ''' </summary>
 Module Apoio
 
@@ -65,10 +66,6 @@ Module Apoio
                          End Sub)
     End Function
 
-End Module
-
-Module Apoio2
-
     ''' <summary>
     ''' Chama um tratador de evento privado da tela, como o WinForms faria.
     ''' </summary>
@@ -114,20 +111,16 @@ Module Apoio2
         Return codigo
     End Function
 
-End Module
-
-Module Apoio3
     'As instâncias padrão das telas do programa (My.Forms)
     Public ReadOnly Property Telas() As Global.CALDAVIO.My.MyProject.MyForms
         Get
             Return Global.CALDAVIO.My.MyProject.Forms
         End Get
     End Property
-End Module
 
-Module Apoio4
     'Fecha a tela; uma mensagem que a validação mostre ao sair é fechada
     Public Function Fecha(ByVal frm As Form) As List(Of String)
         Return Mensagens(Sub() frm.Close())
     End Function
+
 End Module

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Jobs 19 a 21, pelo clsBanco e pelas classes de dados contra o substituto do SQL Server.
+''' O clsBanco, as classes de dados e o relatório contra o substituto do SQL Server.
 ''' </summary>
 Public Class TesteBanco
 

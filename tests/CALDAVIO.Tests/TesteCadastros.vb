@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 10 a 12: produtos, divisões e regiões.
+''' Produtos, divisões e regiões.
 ''' </summary>
 Public Class TesteCadastros
 

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Job 22: os DataSets tipados criados, preenchidos, gravados e lidos de volta em XML.
+''' Os DataSets tipados criados, preenchidos, gravados e lidos de volta em XML.
 ''' </summary>
 Public Class TesteDataSets
 

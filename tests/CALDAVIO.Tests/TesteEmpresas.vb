@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 5 a 7: consulta de empresas, cadastro de empresa e cadastro de contato.
+''' Consulta de empresas, cadastro de empresa e cadastro de contato.
 ''' </summary>
 Public Class TesteEmpresas
 

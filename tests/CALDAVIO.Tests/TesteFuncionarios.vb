@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 
 ''' <summary>
-''' Jobs 8 e 9: consulta e cadastro de funcionários.
+''' Consulta e cadastro de funcionários.
 ''' </summary>
 Public Class TesteFuncionarios
 

@@ -1,8 +1,8 @@
 Imports System.Globalization
 
 ''' <summary>
-''' As regras de clsFuncoesGerais, valida_CNPJ_CPF, SoNumeros, clsHistorico e os dois consertos de
-''' clsEmpresa e do contato.
+''' As regras de clsFuncoesGerais, valida_CNPJ_CPF, SoNumeros e clsHistorico, o estado de entrega
+''' de clsEmpresa e a edição do contato.
 ''' </summary>
 Public Class TesteFuncoes
 

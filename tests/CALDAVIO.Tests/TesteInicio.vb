@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 1 a 4: a primeira tela, o cadastro do cliente, o login e a janela principal.
+''' A primeira tela, o cadastro do cliente, o login e a janela principal.
 ''' </summary>
 Public Class TesteInicio
 

@@ -1,6 +1,5 @@
 ''' <summary>
-''' Jobs 13 a 18: a árvore de vendas, o projeto e as abas de equipamentos, histórico,
-''' concorrentes e cotações.
+''' A árvore de vendas, o projeto e as abas de equipamentos, histórico, concorrentes e cotações.
 ''' </summary>
 Public Class TesteVendas
 
