@@ -22,7 +22,7 @@ Partial Class frmCadastroDivisao
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroDivisao))
         Me.btnIncluirDivisao = New System.Windows.Forms.Button()
         Me.btnExcluirDivisao = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.btnLimpar = New System.Windows.Forms.Button()
         Me.lblCodigo = New System.Windows.Forms.Label()
         Me.gvDivisao = New System.Windows.Forms.DataGridView()
         Me.txtDescricao = New System.Windows.Forms.TextBox()
@@ -35,7 +35,7 @@ Partial Class frmCadastroDivisao
         '
         Me.GroupBox1.Controls.Add(Me.btnIncluirDivisao)
         Me.GroupBox1.Controls.Add(Me.btnExcluirDivisao)
-        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.btnLimpar)
         Me.GroupBox1.Controls.Add(Me.lblCodigo)
         Me.GroupBox1.Controls.Add(Me.gvDivisao)
         Me.GroupBox1.Controls.Add(Me.txtDescricao)
@@ -70,15 +70,15 @@ Partial Class frmCadastroDivisao
         Me.btnExcluirDivisao.TabIndex = 24
         Me.btnExcluirDivisao.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnLimpar
         '
-        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
-        Me.Button3.Location = New System.Drawing.Point(444, 54)
-        Me.Button3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(52, 41)
-        Me.Button3.TabIndex = 23
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnLimpar.Image = CType(resources.GetObject("btnLimpar.Image"), System.Drawing.Image)
+        Me.btnLimpar.Location = New System.Drawing.Point(444, 54)
+        Me.btnLimpar.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnLimpar.Name = "btnLimpar"
+        Me.btnLimpar.Size = New System.Drawing.Size(52, 41)
+        Me.btnLimpar.TabIndex = 23
+        Me.btnLimpar.UseVisualStyleBackColor = True
         '
         'lblCodigo
         '
@@ -134,7 +134,7 @@ Partial Class frmCadastroDivisao
     End Sub
     Friend WithEvents btnIncluirDivisao As System.Windows.Forms.Button
     Friend WithEvents btnExcluirDivisao As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnLimpar As System.Windows.Forms.Button
     Friend WithEvents lblCodigo As System.Windows.Forms.Label
     Friend WithEvents gvDivisao As System.Windows.Forms.DataGridView
     Friend WithEvents txtDescricao As System.Windows.Forms.TextBox

@@ -68,7 +68,7 @@ Public Class frmCadastroDivisao
         lblCodigo.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnLimpar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpar.Click
         LimpaControle()
     End Sub
 

@@ -20,7 +20,7 @@ Partial Class frmCadastroEmpresa
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroEmpresa))
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnMapa = New System.Windows.Forms.Button()
         Me.gdCorporativo = New System.Windows.Forms.DataGridView()
         Me.CboRegiao = New System.Windows.Forms.ComboBox()
         Me.Label18 = New System.Windows.Forms.Label()
@@ -154,7 +154,7 @@ Partial Class frmCadastroEmpresa
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Controls.Add(Me.btnMapa)
         Me.GroupBox1.Controls.Add(Me.gdCorporativo)
         Me.GroupBox1.Controls.Add(Me.CboRegiao)
         Me.GroupBox1.Controls.Add(Me.Label18)
@@ -182,14 +182,14 @@ Partial Class frmCadastroEmpresa
         '
         Me.btnSair.Location = New System.Drawing.Point(844, 502)
         '
-        'Button1
+        'btnMapa
         '
-        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
-        Me.Button1.Location = New System.Drawing.Point(771, 144)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(103, 36)
-        Me.Button1.TabIndex = 85
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnMapa.Image = CType(resources.GetObject("btnMapa.Image"), System.Drawing.Image)
+        Me.btnMapa.Location = New System.Drawing.Point(771, 144)
+        Me.btnMapa.Name = "btnMapa"
+        Me.btnMapa.Size = New System.Drawing.Size(103, 36)
+        Me.btnMapa.TabIndex = 85
+        Me.btnMapa.UseVisualStyleBackColor = True
         '
         'gdCorporativo
         '
@@ -1348,7 +1348,7 @@ Partial Class frmCadastroEmpresa
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnMapa As System.Windows.Forms.Button
     Friend WithEvents gdCorporativo As System.Windows.Forms.DataGridView
     Friend WithEvents CboRegiao As System.Windows.Forms.ComboBox
     Friend WithEvents Label18 As System.Windows.Forms.Label

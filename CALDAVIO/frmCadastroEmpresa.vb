@@ -522,7 +522,7 @@ Public Class frmCadastroEmpresa
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnMapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMapa.Click
         Dim Frm As New frmGoogleMaps
 
         With Frm

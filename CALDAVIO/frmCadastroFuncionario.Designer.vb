@@ -33,8 +33,8 @@ Partial Class frmCadastroFuncionario
         Me.Label14 = New System.Windows.Forms.Label
         Me.Label11 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.PictureBox2 = New System.Windows.Forms.PictureBox
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.picCPFInvalido = New System.Windows.Forms.PictureBox
+        Me.picCPFValido = New System.Windows.Forms.PictureBox
         Me.txtCPF_FUNC = New System.Windows.Forms.TextBox
         Me.Label12 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
@@ -63,8 +63,8 @@ Partial Class frmCadastroFuncionario
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picCPFInvalido, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picCPFValido, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ErrError, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -210,8 +210,8 @@ Partial Class frmCadastroFuncionario
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.PictureBox2)
-        Me.GroupBox2.Controls.Add(Me.PictureBox1)
+        Me.GroupBox2.Controls.Add(Me.picCPFInvalido)
+        Me.GroupBox2.Controls.Add(Me.picCPFValido)
         Me.GroupBox2.Controls.Add(Me.txtCPF_FUNC)
         Me.GroupBox2.Controls.Add(Me.Label12)
         Me.GroupBox2.Controls.Add(Me.Label13)
@@ -227,25 +227,25 @@ Partial Class frmCadastroFuncionario
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Documentos"
         '
-        'PictureBox2
+        'picCPFInvalido
         '
-        Me.PictureBox2.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
-        Me.PictureBox2.Location = New System.Drawing.Point(292, 57)
-        Me.PictureBox2.Name = "PictureBox2"
-        Me.PictureBox2.Size = New System.Drawing.Size(26, 27)
-        Me.PictureBox2.TabIndex = 33
-        Me.PictureBox2.TabStop = False
-        Me.PictureBox2.Visible = False
+        Me.picCPFInvalido.Image = CType(resources.GetObject("picCPFInvalido.Image"), System.Drawing.Image)
+        Me.picCPFInvalido.Location = New System.Drawing.Point(292, 57)
+        Me.picCPFInvalido.Name = "picCPFInvalido"
+        Me.picCPFInvalido.Size = New System.Drawing.Size(26, 27)
+        Me.picCPFInvalido.TabIndex = 33
+        Me.picCPFInvalido.TabStop = False
+        Me.picCPFInvalido.Visible = False
         '
-        'PictureBox1
+        'picCPFValido
         '
-        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
-        Me.PictureBox1.Location = New System.Drawing.Point(292, 57)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(26, 27)
-        Me.PictureBox1.TabIndex = 32
-        Me.PictureBox1.TabStop = False
-        Me.PictureBox1.Visible = False
+        Me.picCPFValido.Image = CType(resources.GetObject("picCPFValido.Image"), System.Drawing.Image)
+        Me.picCPFValido.Location = New System.Drawing.Point(292, 57)
+        Me.picCPFValido.Name = "picCPFValido"
+        Me.picCPFValido.Size = New System.Drawing.Size(26, 27)
+        Me.picCPFValido.TabIndex = 32
+        Me.picCPFValido.TabStop = False
+        Me.picCPFValido.Visible = False
         '
         'txtCPF_FUNC
         '
@@ -469,8 +469,8 @@ Partial Class frmCadastroFuncionario
         Me.GroupBox3.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picCPFInvalido, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picCPFValido, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ErrError, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -487,8 +487,8 @@ Partial Class frmCadastroFuncionario
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPFInvalido As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPFValido As System.Windows.Forms.PictureBox
     Friend WithEvents txtCPF_FUNC As System.Windows.Forms.TextBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label

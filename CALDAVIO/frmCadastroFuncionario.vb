@@ -79,17 +79,17 @@ Public Class frmCadastroFuncionario
 
     Private Sub txtCPF_FUNC_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtCPF_FUNC.Validating
         Try
-            ' Only a full 14-character entry is checked. PictureBox1 and PictureBox2 sit at the
-            ' same spot and only one is shown, valid or invalid.
+            ' Only a full 14-character entry is checked. picCPFValido and picCPFInvalido sit at the
+            ' same spot and only one is shown.
             If txtCPF_FUNC.Text <> String.Empty AndAlso txtCPF_FUNC.Text.Length = txtCPF_FUNC.MaxLength Then
                 Dim CPF As New valida_CNPJ_CPF
                 CPF.cpf = txtCPF_FUNC.Text
                 If CPF.isCpfValido Then
-                    PictureBox1.Visible = True
-                    PictureBox2.Visible = False
+                    picCPFValido.Visible = True
+                    picCPFInvalido.Visible = False
                 Else
-                    PictureBox1.Visible = False
-                    PictureBox2.Visible = True
+                    picCPFValido.Visible = False
+                    picCPFInvalido.Visible = True
                 End If
             Else
                 MsgBox("Informe um valor válido para CPF." & "(" & "Formato: 999.999.999-99" & ")", MsgBoxStyle.Critical)

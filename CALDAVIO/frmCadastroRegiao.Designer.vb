@@ -20,7 +20,7 @@ Partial Class frmCadastroRegiao
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroRegiao))
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnLimpar = New System.Windows.Forms.Button
         Me.gvRegiao = New System.Windows.Forms.DataGridView
         Me.txtDescricao = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
@@ -35,7 +35,7 @@ Partial Class frmCadastroRegiao
         '
         Me.GroupBox1.Controls.Add(Me.btnIncluirRegiao)
         Me.GroupBox1.Controls.Add(Me.btnExcluirRegiao)
-        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.btnLimpar)
         Me.GroupBox1.Controls.Add(Me.lblCodigo)
         Me.GroupBox1.Controls.Add(Me.gvRegiao)
         Me.GroupBox1.Controls.Add(Me.txtDescricao)
@@ -50,15 +50,15 @@ Partial Class frmCadastroRegiao
         '
         Me.btnSair.Location = New System.Drawing.Point(588, 396)
         '
-        'Button3
+        'btnLimpar
         '
-        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
-        Me.Button3.Location = New System.Drawing.Point(447, 53)
-        Me.Button3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(52, 41)
-        Me.Button3.TabIndex = 16
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnLimpar.Image = CType(resources.GetObject("btnLimpar.Image"), System.Drawing.Image)
+        Me.btnLimpar.Location = New System.Drawing.Point(447, 53)
+        Me.btnLimpar.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnLimpar.Name = "btnLimpar"
+        Me.btnLimpar.Size = New System.Drawing.Size(52, 41)
+        Me.btnLimpar.TabIndex = 16
+        Me.btnLimpar.UseVisualStyleBackColor = True
         '
         'gvRegiao
         '
@@ -132,7 +132,7 @@ Partial Class frmCadastroRegiao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnLimpar As System.Windows.Forms.Button
     Friend WithEvents gvRegiao As System.Windows.Forms.DataGridView
     Friend WithEvents txtDescricao As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label

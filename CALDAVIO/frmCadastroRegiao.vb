@@ -66,7 +66,7 @@ Public Class frmCadastroRegiao
         lblCodigo.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnLimpar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpar.Click
         LimpaControle()
     End Sub
 

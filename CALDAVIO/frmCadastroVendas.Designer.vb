@@ -56,8 +56,8 @@ Partial Class frmCadastroVendas
         Me.cboConcorrente = New System.Windows.Forms.ComboBox
         Me.Label17 = New System.Windows.Forms.Label
         Me.TabPage3 = New System.Windows.Forms.TabPage
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnNovoContato = New System.Windows.Forms.Button
+        Me.btnLimpaHistorico = New System.Windows.Forms.Button
         Me.dtProxContatoHist = New System.Windows.Forms.DateTimePicker
         Me.Label22 = New System.Windows.Forms.Label
         Me.lblCodigoHist = New System.Windows.Forms.Label
@@ -515,8 +515,8 @@ Partial Class frmCadastroVendas
         '
         'TabPage3
         '
-        Me.TabPage3.Controls.Add(Me.Button1)
-        Me.TabPage3.Controls.Add(Me.Button3)
+        Me.TabPage3.Controls.Add(Me.btnNovoContato)
+        Me.TabPage3.Controls.Add(Me.btnLimpaHistorico)
         Me.TabPage3.Controls.Add(Me.dtProxContatoHist)
         Me.TabPage3.Controls.Add(Me.Label22)
         Me.TabPage3.Controls.Add(Me.lblCodigoHist)
@@ -544,23 +544,23 @@ Partial Class frmCadastroVendas
         Me.TabPage3.Text = "Histórico"
         Me.TabPage3.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnNovoContato
         '
-        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
-        Me.Button1.Location = New System.Drawing.Point(733, 6)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(50, 41)
-        Me.Button1.TabIndex = 27
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnNovoContato.Image = CType(resources.GetObject("btnNovoContato.Image"), System.Drawing.Image)
+        Me.btnNovoContato.Location = New System.Drawing.Point(733, 6)
+        Me.btnNovoContato.Name = "btnNovoContato"
+        Me.btnNovoContato.Size = New System.Drawing.Size(50, 41)
+        Me.btnNovoContato.TabIndex = 27
+        Me.btnNovoContato.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnLimpaHistorico
         '
-        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
-        Me.Button3.Location = New System.Drawing.Point(623, 80)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(50, 41)
-        Me.Button3.TabIndex = 26
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnLimpaHistorico.Image = CType(resources.GetObject("btnLimpaHistorico.Image"), System.Drawing.Image)
+        Me.btnLimpaHistorico.Location = New System.Drawing.Point(623, 80)
+        Me.btnLimpaHistorico.Name = "btnLimpaHistorico"
+        Me.btnLimpaHistorico.Size = New System.Drawing.Size(50, 41)
+        Me.btnLimpaHistorico.TabIndex = 26
+        Me.btnLimpaHistorico.UseVisualStyleBackColor = True
         '
         'dtProxContatoHist
         '
@@ -983,7 +983,7 @@ Partial Class frmCadastroVendas
     Friend WithEvents cboConcorrente As System.Windows.Forms.ComboBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Public WithEvents Button3 As System.Windows.Forms.Button
+    Public WithEvents btnLimpaHistorico As System.Windows.Forms.Button
     Friend WithEvents dtProxContatoHist As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents lblCodigoHist As System.Windows.Forms.Label
@@ -1021,7 +1021,7 @@ Partial Class frmCadastroVendas
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents txtDivisao As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Public WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents btnNovoContato As System.Windows.Forms.Button
     Friend WithEvents dtPrevFechamento As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label23 As System.Windows.Forms.Label
 

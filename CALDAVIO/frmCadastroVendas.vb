@@ -481,7 +481,7 @@ Public Class frmCadastroVendas
         lblCodigoHist.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnLimpaHistorico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpaHistorico.Click
         LimpaHistorico()
     End Sub
 
@@ -675,7 +675,7 @@ Public Class frmCadastroVendas
     ''' contact can be picked. Refilling clears the selections in the contact, OPP, CheckMate and
     ''' competitor combos; the project type is put back.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnNovoContato_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNovoContato.Click
         Dim objTipo As Object = cboTipo.SelectedValue
         Dim objCont As New frmCadastroContato
         With objCont

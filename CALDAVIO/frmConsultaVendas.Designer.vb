@@ -21,7 +21,7 @@ Partial Class frmConsultaVendas
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmConsultaVendas))
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnPesquisa = New System.Windows.Forms.Button
         Me.tvProduto = New System.Windows.Forms.TreeView
         Me.cboEmpresa = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
@@ -33,7 +33,7 @@ Partial Class frmConsultaVendas
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.btnPesquisa)
         Me.GroupBox1.Controls.Add(Me.tvProduto)
         Me.GroupBox1.Controls.Add(Me.cboEmpresa)
         Me.GroupBox1.Controls.Add(Me.Label1)
@@ -48,14 +48,14 @@ Partial Class frmConsultaVendas
         '
         Me.btnSair.Location = New System.Drawing.Point(709, 536)
         '
-        'Button3
+        'btnPesquisa
         '
-        Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
-        Me.Button3.Location = New System.Drawing.Point(694, 16)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(50, 41)
-        Me.Button3.TabIndex = 27
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnPesquisa.Image = CType(resources.GetObject("btnPesquisa.Image"), System.Drawing.Image)
+        Me.btnPesquisa.Location = New System.Drawing.Point(694, 16)
+        Me.btnPesquisa.Name = "btnPesquisa"
+        Me.btnPesquisa.Size = New System.Drawing.Size(50, 41)
+        Me.btnPesquisa.TabIndex = 27
+        Me.btnPesquisa.UseVisualStyleBackColor = True
         '
         'tvProduto
         '
@@ -108,7 +108,7 @@ Partial Class frmConsultaVendas
         Me.ResumeLayout(False)
 
     End Sub
-    Public WithEvents Button3 As System.Windows.Forms.Button
+    Public WithEvents btnPesquisa As System.Windows.Forms.Button
     Friend WithEvents tvProduto As System.Windows.Forms.TreeView
     Friend WithEvents cboEmpresa As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -103,7 +103,7 @@ Public Class frmConsultaVendas
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnPesquisa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPesquisa.Click
         Me.CarregaTreeview()
     End Sub
 

@@ -77,7 +77,7 @@ Public Class TesteCadastros
         frm.gvDivisao.CurrentCell = linha.Cells(1)
         Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         Assert.Equal(nome, frm.txtDescricao.Text)
-        Aperta(frm.Button3)
+        Aperta(frm.btnLimpar)
         Assert.Equal("", frm.txtDescricao.Text)
         Evento(frm, "gvDivisao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         frm.txtDescricao.Text = nome & " Inox"
@@ -111,7 +111,7 @@ Public Class TesteCadastros
 
         frm.gvRegiao.CurrentCell = linha.Cells(1)
         Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
-        Aperta(frm.Button3)
+        Aperta(frm.btnLimpar)
         Assert.Equal("", frm.txtDescricao.Text)
         Evento(frm, "gvRegiao_CellClick", New DataGridViewCellEventArgs(1, linha.Index))
         Clica(frm.btnExcluirRegiao)

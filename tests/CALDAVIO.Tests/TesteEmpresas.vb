@@ -86,7 +86,7 @@ Public Class TesteEmpresas
         Assert.Equal({"Registro alterado com sucesso!"}, Clica(frm.btnGravar))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM TBL_EMPRESA WHERE NOME_EMP = '" & frm.txtNOME_EMP.Text & "'")))
 
-        Aperta(frm.Button1)
+        Aperta(frm.btnMapa)
         Dim mapa As frmGoogleMaps = principal.MdiChildren.OfType(Of frmGoogleMaps).Single
         Assert.Equal("Rua das Flores, 100", mapa.txtRua.Text)
         Assert.Equal("Sorocaba", mapa.txtCidade.Text)

@@ -26,14 +26,14 @@ Public Class TesteFuncionarios
         Digita(frm, "52998224725")
         Assert.Equal("529.982.247-25", frm.txtCPF_FUNC.Text)
         Evento(frm, "txtCPF_FUNC_Validating", New CancelEventArgs)
-        Assert.True(frm.PictureBox1.Visible)
-        Assert.False(frm.PictureBox2.Visible)
+        Assert.True(frm.picCPFValido.Visible)
+        Assert.False(frm.picCPFInvalido.Visible)
         frm.txtCPF_FUNC.Text = ""
         Digita(frm, "5299822472x4")
         Assert.Equal("529.982.247-24", frm.txtCPF_FUNC.Text)
         Evento(frm, "txtCPF_FUNC_Validating", New CancelEventArgs)
-        Assert.False(frm.PictureBox1.Visible)
-        Assert.True(frm.PictureBox2.Visible)
+        Assert.False(frm.picCPFValido.Visible)
+        Assert.True(frm.picCPFInvalido.Visible)
         frm.txtCPF_FUNC.Text = "529.982"
         Assert.Equal({"Informe um valor válido para CPF.(Formato: 999.999.999-99)"}, Mensagens(Sub() Evento(frm, "txtCPF_FUNC_Validating", New CancelEventArgs)))
         frm.txtCPF_FUNC.Text = "529.982.247-25"

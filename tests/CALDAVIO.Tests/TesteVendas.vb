@@ -44,7 +44,7 @@ Public Class TesteVendas
         Dim frm As New frmConsultaVendas With {.MdiParent = principal}
         Mostra(frm)
         frm.cboEmpresa.SelectedValue = empresa.CODIGO_EMP
-        Aperta(frm.Button3)
+        Aperta(frm.btnPesquisa)
 
         Dim raiz As TreeNode = frm.tvProduto.Nodes(0)
         Assert.Equal(empresa.NOME_EMP, raiz.Text)
@@ -166,13 +166,13 @@ Public Class TesteVendas
         Assert.Equal("Proposta enviada ao cliente", frm.gvHistorico.Rows(0).Cells(2).Value)
 
         Evento(frm, "gvHistorico_CellClick", New DataGridViewCellEventArgs(2, 0))
-        Aperta(frm.Button3)
+        Aperta(frm.btnLimpaHistorico)
         Assert.Equal({"", ""}, {frm.txtHistorico.Text, frm.lblCodigoHist.Text})
         Evento(frm, "gvHistorico_CellClick", New DataGridViewCellEventArgs(2, 0))
         Aperta(frm.btnExcluiHistorico)
         Assert.Equal(0, frm.gvHistorico.RowCount)
 
-        ComDialogo(Sub() Aperta(frm.Button1),
+        ComDialogo(Sub() Aperta(frm.btnNovoContato),
                    Sub(dialogo)
                        Dim novo As frmCadastroContato = DirectCast(dialogo, frmCadastroContato)
                        novo.txtNome_cont.Text = "Rafael"
